@@ -10,21 +10,21 @@ Public Class Circle
     ''' </summary>
     Public Overrides Property Top() As Single
         Get
-            Top = sxCenter - sRadius
+            Top = syCenter - sRadius
         End Get
         Set(ByVal Value As Single)
             ' Only the center is stored, so a later Radius change keeps the center and moves this
             ' edge.
-            sxCenter = Value + sRadius
+            syCenter = Value + sRadius
         End Set
     End Property
 
     Public Overrides Property Left() As Single
         Get
-            Left = syCenter - sRadius
+            Left = sxCenter - sRadius
         End Get
         Set(ByVal Value As Single)
-            syCenter = Value + sRadius
+            sxCenter = Value + sRadius
         End Set
     End Property
 

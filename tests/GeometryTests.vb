@@ -7,8 +7,8 @@ Public Class GeometryTests
         Assert.Equal(5541.77, C.Area(), 2)
         Assert.Equal(263.89, C.Perimeter(), 2)
         C.Center(10, 20)
-        Assert.Equal(-32.0F, C.Top)
-        Assert.Equal(-22.0F, C.Left)
+        Assert.Equal(-22.0F, C.Top)
+        Assert.Equal(-32.0F, C.Left)
     End Sub
 
     <Fact>
@@ -16,10 +16,10 @@ Public Class GeometryTests
         Dim C As New Circle
         C.Radius = 42
         C.Top = 0
-        C.Left = 0
+        C.Left = 10
         C.Radius = 2
         Assert.Equal(40.0F, C.Top)
-        Assert.Equal(40.0F, C.Left)
+        Assert.Equal(50.0F, C.Left)
     End Sub
 
     <Fact>
@@ -30,11 +30,11 @@ Public Class GeometryTests
         Assert.Equal(113.1, S.Volume(), 1)
         Assert.Equal(18.85, S.Perimeter(), 2)
         S.Center(1, 2, 5)
-        Assert.Equal(-2.0F, S.Top)
-        Assert.Equal(-1.0F, S.Left)
+        Assert.Equal(-1.0F, S.Top)
+        Assert.Equal(-2.0F, S.Left)
         Assert.Equal(2.0F, S.Front)
         S.Center(7, 8)
-        Assert.Equal(4.0F, S.Top)
+        Assert.Equal(5.0F, S.Top)
         Assert.Equal(2.0F, S.Front)
     End Sub
 

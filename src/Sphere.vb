@@ -4,7 +4,7 @@
 Public Class Sphere
     Inherits Circle
 
-    Private sCenter As Single 'center on Z axis
+    Private szCenter As Single 'center on Z axis
 
     Public Overrides Function Area() As Single
         Area = 4 * Math.PI * Radius ^ 2
@@ -15,7 +15,7 @@ Public Class Sphere
     ''' </summary>
     Public Overloads Sub Center(ByVal X As Single, ByVal Y As Single, ByVal Z As Single)
         MyBase.Center(X, Y)
-        sCenter = Z
+        szCenter = Z
     End Sub
 
     Public Function Volume() As Single
@@ -25,10 +25,10 @@ Public Class Sphere
 
     Public Property Front() As Single
         Get
-            Front = sCenter - Radius
+            Front = szCenter - Radius
         End Get
         Set(ByVal Value As Single)
-            sCenter = Value + Radius
+            szCenter = Value + Radius
         End Set
     End Property
 
